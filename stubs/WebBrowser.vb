@@ -73,6 +73,7 @@ Namespace Mono.WebKit
                 Case "get_Navigation", "get_Document"
                     Return GetTransparentProxy()
                 Case "Go"
+                    If TypeOf args(0) Is Integer Then Return Nothing
                     Dim address As Uri = Nothing
                     Dim text = TryCast(args(0), String)
                     If text = "" Then text = "about:blank"
