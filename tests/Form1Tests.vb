@@ -23,6 +23,13 @@ Public Class Form1Tests
         Loop
     End Sub
 
+    ''' <summary>Types an address and clicks Go, then lets the page load.</summary>
+    Private Shared Sub Visit(ByVal form As Duck_Web_Browser.Form1, ByVal address As String)
+        form.ComboBox1.Text = address
+        form.Button6.PerformClick()
+        Settle()
+    End Sub
+
     Private Shared Function Completions(ByVal form As Duck_Web_Browser.Form1) As List(Of String)
         Dim seen As New List(Of String)
         AddHandler form.WebBrowser1.DocumentCompleted, Sub(sender, e) seen.Add(e.Url.ToString)
@@ -42,9 +49,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub GoNavigatesToTheAddressBox()
         Using form = Started()
-            form.ComboBox1.Text = "duck.example"
-            form.Button6.PerformClick()
-            Settle()
+            Visit(form, "duck.example")
             Assert.Equal("http://duck.example/", form.ComboBox1.Text)
         End Using
     End Sub
@@ -78,9 +83,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub BackThenForward()
         Using form = Started()
-            form.ComboBox1.Text = "duck.example"
-            form.Button6.PerformClick()
-            Settle()
+            Visit(form, "duck.example")
             form.Back.PerformClick()
             Settle()
             Assert.Equal(StartPage, form.ComboBox1.Text)
@@ -115,9 +118,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub HomeGoesToTheStartPage()
         Using form = Started()
-            form.ComboBox1.Text = "duck.example"
-            form.Button6.PerformClick()
-            Settle()
+            Visit(form, "duck.example")
             form.Home.PerformClick()
             Settle()
             Assert.Equal(StartPage, form.ComboBox1.Text)
@@ -157,9 +158,7 @@ Public Class Form1Tests
             Dim whileLoading As New List(Of String)
             AddHandler form.WebBrowser1.ProgressChanged,
                 Sub(sender, e) whileLoading.Add($"{form.ProgressBar1.Value} {form.ProgressBar1.Visible} {form.ToolStripStatusLabel1.Visible}")
-            form.ComboBox1.Text = "duck.example"
-            form.Button6.PerformClick()
-            Settle()
+            Visit(form, "duck.example")
             Assert.Equal({"50 True False", "100 True False"}, whileLoading)
             Assert.Equal("http://duck.example/", form.ComboBox1.Text)
             Assert.True(form.ToolStripStatusLabel1.Visible)
