@@ -42,14 +42,14 @@ Partial Public Class Form1
         'Ok here you have the search button
         'Read as many google you as checked, and if it is it will take the URL to google and do the search
         If RadioButton1.Checked Then
-            WebBrowser1.Navigate("http://www.google.co.in/search?hl=en&q=" + ComboBox2.Text + "&btnG=Google+Search&meta=")
+            WebBrowser1.Navigate("http://www.google.co.in/search?hl=en&q=" + Uri.EscapeDataString(ComboBox2.Text) + "&btnG=Google+Search&meta=")
         End If
 
         If RadioButton2.Checked Then
-            WebBrowser1.Navigate("http://search.yahoo.com/search?p=" + ComboBox2.Text + "&fr=yfp-t-501&toggle=1&cop=mss&ei=UTF-8&fp_ip=IN&vc=")
+            WebBrowser1.Navigate("http://search.yahoo.com/search?p=" + Uri.EscapeDataString(ComboBox2.Text) + "&fr=yfp-t-501&toggle=1&cop=mss&ei=UTF-8&fp_ip=IN&vc=")
         End If
         If RadioButton3.Checked Then
-            WebBrowser1.Navigate("http://www.youtube.com/results?search_query=" + ComboBox2.Text + "&search_type=&aq=-1&oq=")
+            WebBrowser1.Navigate("http://www.youtube.com/results?search_query=" + Uri.EscapeDataString(ComboBox2.Text) + "&search_type=&aq=-1&oq=")
             'Here you see that it will open up youtube if the Youtube button is checked
         End If
 

@@ -137,6 +137,11 @@ Public Class Form1Tests
             form.Button7.PerformClick()
             Settle()
             Assert.Equal("http://search.yahoo.com/search?p=ducks&fr=yfp-t-501&toggle=1&cop=mss&ei=UTF-8&fp_ip=IN&vc=", form.ComboBox1.Text)
+            form.ComboBox2.Text = "duck & goose #1+2%"
+            form.RadioButton1.Checked = True
+            form.Button7.PerformClick()
+            Settle()
+            Assert.Equal("http://www.google.co.in/search?hl=en&q=duck%20%26%20goose%20%231%2B2%25&btnG=Google+Search&meta=", form.WebBrowser1.Url.AbsoluteUri)
         End Using
     End Sub
 
