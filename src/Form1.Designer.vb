@@ -33,15 +33,15 @@ Partial Class Form1
         Me.ColorDialog1 = New System.Windows.Forms.ColorDialog()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.NewWindwToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PrintToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PrintPreviewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.PropertiesToolStripMenuItem = New System.Windows.Forms.ToolStripSeparator()
+        Me.PropertiesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.ExitToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ThemeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RegularToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.BlackAndWhiteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GrayToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.GoldToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.LimeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.WebsiteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -140,33 +140,33 @@ Partial Class Form1
         '
         'FileToolStripMenuItem
         '
-        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewWindwToolStripMenuItem, Me.PrintToolStripMenuItem, Me.PrintPreviewToolStripMenuItem, Me.PropertiesToolStripMenuItem, Me.ExitToolStripMenuItem1})
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PrintToolStripMenuItem, Me.PrintPreviewToolStripMenuItem, Me.PropertiesToolStripMenuItem, Me.ToolStripSeparator1, Me.ExitToolStripMenuItem1})
         Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
         Me.FileToolStripMenuItem.Size = New System.Drawing.Size(35, 20)
         Me.FileToolStripMenuItem.Text = "File"
-        '
-        'NewWindwToolStripMenuItem
-        '
-        Me.NewWindwToolStripMenuItem.Name = "NewWindwToolStripMenuItem"
-        Me.NewWindwToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
-        Me.NewWindwToolStripMenuItem.Text = "Print"
         '
         'PrintToolStripMenuItem
         '
         Me.PrintToolStripMenuItem.Name = "PrintToolStripMenuItem"
         Me.PrintToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
-        Me.PrintToolStripMenuItem.Text = "PrintPreview"
+        Me.PrintToolStripMenuItem.Text = "Print"
         '
         'PrintPreviewToolStripMenuItem
         '
         Me.PrintPreviewToolStripMenuItem.Name = "PrintPreviewToolStripMenuItem"
         Me.PrintPreviewToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
-        Me.PrintPreviewToolStripMenuItem.Text = "Properties"
+        Me.PrintPreviewToolStripMenuItem.Text = "PrintPreview"
         '
         'PropertiesToolStripMenuItem
         '
         Me.PropertiesToolStripMenuItem.Name = "PropertiesToolStripMenuItem"
-        Me.PropertiesToolStripMenuItem.Size = New System.Drawing.Size(149, 6)
+        Me.PropertiesToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.PropertiesToolStripMenuItem.Text = "Properties"
+        '
+        'ToolStripSeparator1
+        '
+        Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
+        Me.ToolStripSeparator1.Size = New System.Drawing.Size(149, 6)
         '
         'ExitToolStripMenuItem1
         '
@@ -176,7 +176,7 @@ Partial Class Form1
         '
         'ThemeToolStripMenuItem
         '
-        Me.ThemeToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RegularToolStripMenuItem, Me.BlackAndWhiteToolStripMenuItem, Me.GrayToolStripMenuItem, Me.LimeToolStripMenuItem})
+        Me.ThemeToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RegularToolStripMenuItem, Me.BlackAndWhiteToolStripMenuItem, Me.GoldToolStripMenuItem, Me.LimeToolStripMenuItem})
         Me.ThemeToolStripMenuItem.Name = "ThemeToolStripMenuItem"
         Me.ThemeToolStripMenuItem.Size = New System.Drawing.Size(51, 20)
         Me.ThemeToolStripMenuItem.Text = "Theme"
@@ -193,11 +193,11 @@ Partial Class Form1
         Me.BlackAndWhiteToolStripMenuItem.Size = New System.Drawing.Size(162, 22)
         Me.BlackAndWhiteToolStripMenuItem.Text = "Black And White"
         '
-        'GrayToolStripMenuItem
+        'GoldToolStripMenuItem
         '
-        Me.GrayToolStripMenuItem.Name = "GrayToolStripMenuItem"
-        Me.GrayToolStripMenuItem.Size = New System.Drawing.Size(162, 22)
-        Me.GrayToolStripMenuItem.Text = "Gold"
+        Me.GoldToolStripMenuItem.Name = "GoldToolStripMenuItem"
+        Me.GoldToolStripMenuItem.Size = New System.Drawing.Size(162, 22)
+        Me.GoldToolStripMenuItem.Text = "Gold"
         '
         'LimeToolStripMenuItem
         '
@@ -384,9 +384,9 @@ Partial Class Form1
     Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents NewWindwToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PrintToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PrintPreviewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PropertiesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ThemeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RegularToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BlackAndWhiteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -408,9 +408,9 @@ Partial Class Form1
     Friend WithEvents HelpToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents WebsiteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents GrayToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GoldToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PropertiesToolStripMenuItem As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents LimeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ContactToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 

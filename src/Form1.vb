@@ -4,10 +4,7 @@ Partial Public Class Form1
         WebBrowser1.Navigate(ComboBox1.Text)
     End Sub
 
-    ''' <summary>
-    ''' The Exit menu item triggers this handler. The other listed member is a ToolStripSeparator.
-    ''' </summary>
-    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PropertiesToolStripMenuItem.Click, ExitToolStripMenuItem1.Click
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripSeparator1.Click, ExitToolStripMenuItem1.Click
         Close()
 
     End Sub
@@ -161,27 +158,17 @@ Partial Public Class Form1
 
     End Sub
 
-    ''' <summary>
-    ''' The designer item behind this handler has the caption "Print". The three File items have
-    ''' names that differ from their captions, so match them by the Handles clause.
-    ''' </summary>
-    Private Sub PrintToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewWindwToolStripMenuItem.Click
+    Private Sub PrintToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripMenuItem.Click
         WebBrowser1.ShowPrintDialog()
 
     End Sub
 
-    ''' <summary>
-    ''' This handler runs for the item captioned "PrintPreview".
-    ''' </summary>
-    Private Sub PrintPreviewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripMenuItem.Click
+    Private Sub PrintPreviewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintPreviewToolStripMenuItem.Click
         WebBrowser1.ShowPrintPreviewDialog()
         'I made the print preview dialog work
     End Sub
 
-    ''' <summary>
-    ''' This handler runs for the item captioned "Properties".
-    ''' </summary>
-    Private Sub PropertiesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintPreviewToolStripMenuItem.Click
+    Private Sub PropertiesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PropertiesToolStripMenuItem.Click
         WebBrowser1.ShowPropertiesDialog()
         'I made the properties dialog work!
 
@@ -233,10 +220,7 @@ Partial Public Class Form1
 
     End Sub
 
-    ''' <summary>
-    ''' This handler runs for the item captioned "Gold".
-    ''' </summary>
-    Private Sub GrayToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GrayToolStripMenuItem.Click
+    Private Sub GoldToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoldToolStripMenuItem.Click
         BackColor = Color.Gold
         ForeColor = Color.Empty
 

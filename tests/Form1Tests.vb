@@ -193,7 +193,7 @@ Public Class Form1Tests
             Assert.Equal(Color.White, form.Back.BackColor)
             Assert.Equal(Color.DeepSkyBlue, form.HelpToolStripMenuItem1.ForeColor)
 
-            form.GrayToolStripMenuItem.PerformClick()
+            form.GoldToolStripMenuItem.PerformClick()
             Assert.Equal(Color.Gold, form.BackColor)
             Assert.Equal(Color.Gold, form.Back.BackColor)
             Assert.Equal(Color.DeepSkyBlue, form.ComboBox1.BackColor)
