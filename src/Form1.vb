@@ -9,13 +9,13 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Back.Click
+    Private Sub Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Back.Click
         WebBrowser1.GoBack()
     End Sub
     'Back button function
 
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Forward.Click
+    Private Sub Forward_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Forward.Click
         WebBrowser1.GoForward()
     End Sub
 
@@ -24,7 +24,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel.Click
+    Private Sub Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel.Click
         WebBrowser1.Stop()
         'An stop button that stops the program from loading
     End Sub
@@ -80,7 +80,7 @@ Partial Public Class Form1
     ''' Each theme sets only its own list of properties. Anything it leaves untouched keeps the
     ''' colour from the theme used before.
     ''' </summary>
-    Private Sub BlackWhiteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BlackAndWhiteToolStripMenuItem.Click
+    Private Sub BlackAndWhiteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BlackAndWhiteToolStripMenuItem.Click
         BackColor = Color.Black
         BackColor = Color.Black
         ComboBox1.BackColor = Color.White
@@ -174,7 +174,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Home.Click
+    Private Sub Home_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Home.Click
         ' This is the same address the designer loads at start-up.
         WebBrowser1.Navigate("http://www.google.be/")
 
