@@ -82,7 +82,6 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub BlackAndWhiteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BlackAndWhiteToolStripMenuItem.Click
         BackColor = Color.Black
-        BackColor = Color.Black
         ComboBox1.BackColor = Color.White
         ComboBox2.BackColor = Color.White
         ComboBox1.ForeColor = Color.Black
@@ -197,12 +196,12 @@ Partial Public Class Form1
     Private Sub WebBrowser1_ProgressChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserProgressChangedEventArgs) Handles WebBrowser1.ProgressChanged
         'When progress bar is changed
         Dim newValueF, maxValueF As Single
-        newValueF = CSng(e.CurrentProgress)
-        maxValueF = CSng(e.MaximumProgress)
+        newValueF = e.CurrentProgress
+        maxValueF = e.MaximumProgress
         ' Keeps ProgressBar1.Value inside its default 0 to 100 range and avoids dividing by zero,
         ' since a value outside that range throws. For example, 50 of 200 gives 25.
         If maxValueF > 0 AndAlso newValueF >= 0 AndAlso newValueF <= maxValueF Then
-            ProgressBar1.Value = CInt(newValueF / maxValueF * 100)
+            ProgressBar1.Value = CInt(newValueF / maxValueF * ProgressBar1.Maximum)
         End If
         ' The bar is shown on every progress event, even one skipped by the check above.
         ' DocumentCompleted hides it again.
