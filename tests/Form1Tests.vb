@@ -1,5 +1,5 @@
 ''' <summary>
-''' Each job of Form1, through its controls as a user starts it. The browser engine is the stand-in
+''' What Form1 does, through its controls as a user starts it. The browser engine is the stand-in
 ''' from stubs/, loaded by Mono with MONO_BROWSER_ENGINE=webkit.
 ''' </summary>
 Public Class Form1Tests
